@@ -56,19 +56,32 @@ Public Class JobTests
     Public Sub StartOpensForm1AndClosingItEndsTheProgram()
         Dim main As Form1 = Nothing
         Dim isMainForm As Boolean, border As FormBorderStyle, iconWidth As Integer, moved As Size
+        Dim header, body As Color, failure As Exception = Nothing
         WhileIdle(Sub()
                       If main IsNot Nothing OrElse Application.OpenForms.Count = 0 Then Return
                       main = Forms.Form1
-                      isMainForm = Application.OpenForms(0) Is main AndAlso main.Visible
-                      border = main.FormBorderStyle
-                      iconWidth = main.Icon.Width
-                      moved = Drag(main.DroneTheme1, New Point(100, 10), New Point(150, 50))
+                      Try
+                          isMainForm = Application.OpenForms(0) Is main AndAlso main.Visible
+                          border = main.FormBorderStyle
+                          iconWidth = main.Icon.Width
+                          Dim theme As DroneTheme = main.DroneTheme1
+                          Using shot As New Bitmap(theme.Width, theme.Height)
+                              theme.DrawToBitmap(shot, theme.ClientRectangle)
+                              header = shot.GetPixel(theme.Width \ 2, 10)
+                              body = shot.GetPixel(theme.Width \ 2, 40)
+                          End Using
+                          moved = Drag(main.DroneTheme1, New Point(100, 10), New Point(150, 50))
+                      Catch ex As Exception
+                          failure = ex
+                      End Try
                       Press(main.DroneButton4)
                   End Sub,
                   Sub() Log_Organizer.My.MyApplication.Main(New String() {}))
+        Assert.Null(failure)
         Assert.True(isMainForm)
         Assert.Equal(FormBorderStyle.None, border)
         Assert.Equal(32, iconWidth)
+        Assert.NotEqual(body, header)
         Assert.Equal(New Size(50, 40), moved)
         Assert.True(main.IsDisposed)
     End Sub
