@@ -112,44 +112,37 @@ Public Class JobTests
         Assert.Equal({"b", "a", "", "B"}, main.TextBox1.Lines)
     End Sub
 
+    ''' <summary>
+    ''' Opens a phrase dialog with the open button, types the phrase into its TextBox2 and presses the
+    ''' named button (DroneButton4 is Ok, DroneButton3 Cancel), which must close the dialog.
+    ''' </summary>
+    Private Shared Sub Answer(ByVal open As Control, ByVal dialog As Func(Of Form), ByVal phrase As String, ByVal button As String)
+        Press(open)
+        Dim form As Form = dialog()
+        Assert.True(form.Visible)
+        form.Controls.Find("TextBox2", True).Single().Text = phrase
+        Press(form.Controls.Find(button, True).Single())
+        Assert.True(form.IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub RemovePhraseOkRemovesItFromEachLineAndCancelOnlyCloses()
         Dim main As Form1 = Forms.Form1
         main.TextBox1.Lines = {"xaay", "b a"}
-        Press(main.DroneButton2)
-        Dim dialog As Form2 = Forms.Form2
-        Assert.True(dialog.Visible)
-        dialog.TextBox2.Text = "a"
-        Press(dialog.DroneButton4)
+        Answer(main.DroneButton2, Function() Forms.Form2, "a", "DroneButton4")
         Assert.Equal({"xy", "b "}, main.TextBox1.Lines)
-        Assert.True(dialog.IsDisposed)
-
-        Press(main.DroneButton2)
-        dialog = Forms.Form2
-        dialog.TextBox2.Text = "x"
-        Press(dialog.DroneButton3)
+        Answer(main.DroneButton2, Function() Forms.Form2, "x", "DroneButton3")
         Assert.Equal({"xy", "b "}, main.TextBox1.Lines)
-        Assert.True(dialog.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub IsolateLinesOkKeepsTheLinesHoldingThePhraseAndCancelOnlyCloses()
         Dim main As Form1 = Forms.Form1
         main.TextBox1.Lines = {"keep a", "drop", "A", "a"}
-        Press(main.DroneButton3)
-        Dim dialog As Form3 = Forms.Form3
-        Assert.True(dialog.Visible)
-        dialog.TextBox2.Text = "a"
-        Press(dialog.DroneButton4)
+        Answer(main.DroneButton3, Function() Forms.Form3, "a", "DroneButton4")
         Assert.Equal({"keep a", "a"}, main.TextBox1.Lines)
-        Assert.True(dialog.IsDisposed)
-
-        Press(main.DroneButton3)
-        dialog = Forms.Form3
-        dialog.TextBox2.Text = "keep"
-        Press(dialog.DroneButton3)
+        Answer(main.DroneButton3, Function() Forms.Form3, "keep", "DroneButton3")
         Assert.Equal({"keep a", "a"}, main.TextBox1.Lines)
-        Assert.True(dialog.IsDisposed)
     End Sub
 
     <Fact>
