@@ -132,7 +132,7 @@ End Class
 Public MustInherit Class ThemeContainer
     Inherits ThemeControl
 
-    Protected Const HeaderHeight As Integer = 30
+    Private Const HeaderHeight As Integer = 30
     Private Const Edge As Integer = 6
 
     Private Grab As Point
