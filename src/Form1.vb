@@ -34,7 +34,7 @@ Public Class Form1
         Dim items As New List(Of String)(TextBox1.Lines())
         ' Distinct keeps the first copy of each line and is case-sensitive. Repeated empty lines
         ' collapse to one.
-        TextBox1.Lines = items.Select(Function(s) s).Distinct.ToArray
+        TextBox1.Lines = items.Distinct.ToArray
     End Sub
 
     Private Sub DroneButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DroneButton2.Click
@@ -83,8 +83,8 @@ Public Class Form1
         Dim newList = New List(Of String)(TextBox1.Lines())
         ' Duplicates are total minus distinct lines. For example, "a", "b", "a", "" gives 4 total,
         ' 3 distinct and 1 duplicate. Empty lines count as lines here.
-        Label4.Text = "Duplicate Lines: " & TextBox1.Lines.Count - newList.Select(Function(s) s).Distinct.Count
-        Label1.Text = "Unique Lines: " & newList.Select(Function(s) s).Distinct.Count
+        Label4.Text = "Duplicate Lines: " & TextBox1.Lines.Count - newList.Distinct.Count
+        Label1.Text = "Unique Lines: " & newList.Distinct.Count
         For n As Integer = newList.Count - 1 To 0 Step -1
             ' The one-space string converts to its first Char, so only plain spaces are counted,
             ' not tabs.
