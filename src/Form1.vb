@@ -86,9 +86,8 @@ Public Class Form1
         Label4.Text = "Duplicate Lines: " & TextBox1.Lines.Count - newList.Distinct.Count
         Label1.Text = "Unique Lines: " & newList.Distinct.Count
         For n As Integer = newList.Count - 1 To 0 Step -1
-            ' The one-space string converts to its first Char, so only plain spaces are counted,
-            ' not tabs.
-            count = count + CountCharacter(newList(n), " " & "")
+            ' Only plain spaces are counted, not tabs.
+            count = count + CountCharacter(newList(n), " "c)
 
         Next
         Label5.Text = "Spaces: " & count
@@ -108,7 +107,7 @@ Public Class Form1
         Dim strPhrase As String = Form2.TextBox2.Text
         Dim items As New List(Of String)(TextBox1.Lines())
         For n As Integer = items.Count - 1 To 0 Step -1
-            items(n) = items(n).Replace(" " & "", "")
+            items(n) = items(n).Replace(" ", "")
         Next
         TextBox1.Lines = items.ToArray()
     End Sub
