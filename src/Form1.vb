@@ -58,7 +58,6 @@ Public Class Form1
     End Sub
 
     Private Sub DroneButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DroneButton7.Click
-        Dim strPhrase As String = Form3.TextBox2.Text
         Dim items As New List(Of String)(TextBox1.Lines())
         For n As Integer = items.Count - 1 To 0 Step -1
             ' Only lines that are exactly empty are removed. Lines holding only spaces stay.
@@ -104,7 +103,6 @@ Public Class Form1
     End Sub
 
     Private Sub DroneButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DroneButton10.Click
-        Dim strPhrase As String = Form2.TextBox2.Text
         Dim items As New List(Of String)(TextBox1.Lines())
         For n As Integer = items.Count - 1 To 0 Step -1
             items(n) = items(n).Replace(" ", "")
